@@ -160,7 +160,7 @@ Partial Class Form1
         '
         Me.Label3.Location = New System.Drawing.Point(336, 80)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(40, 12)
+        Me.Label3.Size = New System.Drawing.Size(40, 16)
         Me.Label3.TabIndex = 13
         Me.Label3.Text = "0"
         '
@@ -216,7 +216,7 @@ Partial Class Form1
         '
         Me.Label10.Location = New System.Drawing.Point(232, 160)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(40, 12)
+        Me.Label10.Size = New System.Drawing.Size(40, 16)
         Me.Label10.TabIndex = 20
         Me.Label10.Text = "0"
         '
@@ -224,7 +224,7 @@ Partial Class Form1
         '
         Me.Label11.Location = New System.Drawing.Point(336, 160)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(40, 12)
+        Me.Label11.Size = New System.Drawing.Size(40, 16)
         Me.Label11.TabIndex = 21
         Me.Label11.Text = "0"
         '
@@ -248,7 +248,7 @@ Partial Class Form1
         '
         Me.Label14.Location = New System.Drawing.Point(232, 192)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(40, 12)
+        Me.Label14.Size = New System.Drawing.Size(40, 16)
         Me.Label14.TabIndex = 24
         Me.Label14.Text = "0"
         '
@@ -256,7 +256,7 @@ Partial Class Form1
         '
         Me.Label15.Location = New System.Drawing.Point(336, 192)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(40, 12)
+        Me.Label15.Size = New System.Drawing.Size(40, 16)
         Me.Label15.TabIndex = 25
         Me.Label15.Text = "0"
         '
@@ -280,7 +280,7 @@ Partial Class Form1
         '
         Me.Label18.Location = New System.Drawing.Point(232, 216)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(40, 12)
+        Me.Label18.Size = New System.Drawing.Size(40, 16)
         Me.Label18.TabIndex = 28
         Me.Label18.Text = "0"
         '
@@ -288,7 +288,7 @@ Partial Class Form1
         '
         Me.Label19.Location = New System.Drawing.Point(336, 216)
         Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(40, 12)
+        Me.Label19.Size = New System.Drawing.Size(40, 16)
         Me.Label19.TabIndex = 29
         Me.Label19.Text = "0"
         '
@@ -312,7 +312,7 @@ Partial Class Form1
         '
         Me.Label22.Location = New System.Drawing.Point(232, 240)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(40, 12)
+        Me.Label22.Size = New System.Drawing.Size(40, 16)
         Me.Label22.TabIndex = 32
         Me.Label22.Text = "0"
         '
@@ -320,7 +320,7 @@ Partial Class Form1
         '
         Me.Label23.Location = New System.Drawing.Point(336, 240)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(40, 12)
+        Me.Label23.Size = New System.Drawing.Size(40, 16)
         Me.Label23.TabIndex = 33
         Me.Label23.Text = "0"
         '
@@ -344,7 +344,7 @@ Partial Class Form1
         '
         Me.Label26.Location = New System.Drawing.Point(232, 264)
         Me.Label26.Name = "Label26"
-        Me.Label26.Size = New System.Drawing.Size(40, 12)
+        Me.Label26.Size = New System.Drawing.Size(40, 16)
         Me.Label26.TabIndex = 36
         Me.Label26.Text = "0"
         '
@@ -352,7 +352,7 @@ Partial Class Form1
         '
         Me.Label27.Location = New System.Drawing.Point(336, 264)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(40, 12)
+        Me.Label27.Size = New System.Drawing.Size(40, 16)
         Me.Label27.TabIndex = 37
         Me.Label27.Text = "0"
         '
@@ -376,7 +376,7 @@ Partial Class Form1
         '
         Me.Label30.Location = New System.Drawing.Point(232, 288)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(40, 12)
+        Me.Label30.Size = New System.Drawing.Size(40, 16)
         Me.Label30.TabIndex = 40
         Me.Label30.Text = "0"
         '
@@ -384,7 +384,7 @@ Partial Class Form1
         '
         Me.Label31.Location = New System.Drawing.Point(336, 288)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(40, 12)
+        Me.Label31.Size = New System.Drawing.Size(40, 16)
         Me.Label31.TabIndex = 41
         Me.Label31.Text = "0"
         '
@@ -408,7 +408,7 @@ Partial Class Form1
         '
         Me.Label34.Location = New System.Drawing.Point(232, 312)
         Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(40, 12)
+        Me.Label34.Size = New System.Drawing.Size(40, 16)
         Me.Label34.TabIndex = 44
         Me.Label34.Text = "0"
         '
@@ -416,7 +416,7 @@ Partial Class Form1
         '
         Me.Label35.Location = New System.Drawing.Point(336, 312)
         Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(40, 12)
+        Me.Label35.Size = New System.Drawing.Size(40, 16)
         Me.Label35.TabIndex = 45
         Me.Label35.Text = "0"
         '
