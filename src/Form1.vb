@@ -68,11 +68,11 @@ Public Class Form1
 
         Label31.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (5 - Label3.text)))
 
-        ' Once 15 * (6 + correction) passes 90 degrees, the tangent turns negative and this angle
-        ' changes sign.
-        Label34.text = 57.29564553093965 * System.Math.Atan((System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335)) * (System.Math.Tan(0.26180000000000003 * (6 + Label3.text))))
+        ' 15 * (6 +/- correction) can pass 90 degrees, so the six o'clock lines take Atan2 of
+        ' sin(latitude) * sin(hour angle) over cos(hour angle), which goes on past 90 degrees.
+        Label34.text = 57.29564553093965 * System.Math.Atan2(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Sin(0.26180000000000003 * (6 + Label3.text)), System.Math.Cos(0.26180000000000003 * (6 + Label3.text)))
 
-        Label35.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (6 - Label3.text)))
+        Label35.text = 57.29564553093965 * System.Math.Atan2(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Sin(0.26180000000000003 * (6 - Label3.text)), System.Math.Cos(0.26180000000000003 * (6 - Label3.text)))
     End Sub
 
 #End Region

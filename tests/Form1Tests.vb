@@ -42,8 +42,8 @@ Public Class Form1Tests
     End Sub
 
     ' Longitude 80 on meridian 75 puts the sun 20 minutes behind the clock: morning hour lines
-    ' take hours + 0.3333, afternoon ones hours - 0.3333, and the 6 o'clock morning line, past
-    ' 90 degrees, turns negative.
+    ' take hours + 0.3333, afternoon ones hours - 0.3333, and the 6 o'clock morning line goes
+    ' past 90 degrees. Longitude 70, east of the meridian, takes the afternoon one past 90.
     <Fact>
     Public Sub CalculateGivesEveryHourLineFromTheTypedPlace()
         Using form As New Form1
@@ -53,7 +53,7 @@ Public Class Form1Tests
             form.Controls("TextBox4").Text = "75"
             CType(form.Controls("Button2"), Button).PerformClick()
             Assert.Equal(0.33333, Figure(form, "Label3"), 5)
-            Dim morning() As Double = {3.21874, 13.16785, 24.23183, 37.4538, 54.04126, 74.66032, -82.24868}
+            Dim morning() As Double = {3.21874, 13.16785, 24.23183, 37.4538, 54.04126, 74.66032, 97.7509}
             Dim afternoon() As Double = {-3.21874, 6.46637, 16.68544, 28.34083, 42.5519, 60.47997, 82.24933}
             For hour As Integer = 0 To 6
                 Assert.Equal(morning(hour), Figure(form, "Label" & (10 + 4 * hour)), 3)
@@ -61,6 +61,10 @@ Public Class Form1Tests
             Next
             Assert.Equal("Horizontal Dial figures ready", form.Controls("Label1").Text)
             Assert.Equal("calculated", form.Controls("Button2").Text)
+            form.Controls("TextBox3").Text = "70"
+            CType(form.Controls("Button2"), Button).PerformClick()
+            Assert.Equal(82.24933, Figure(form, "Label34"), 3)
+            Assert.Equal(97.7509, Figure(form, "Label35"), 3)
         End Using
     End Sub
 
