@@ -46,7 +46,7 @@ Public Class Form1
         ' about 1.73 degrees at noon.
         Label10.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (0 + Label3.text))) 'CONVERTS "ATAN" FROM RADIANS TO DEGREES
 
-        Label11.text = Cdbl(-label10.text) 
+        Label11.text = -label10.text 
 
         Label14.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (1 + Label3.text)))
         
