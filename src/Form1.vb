@@ -41,38 +41,38 @@ Public Class Form1
         Label3.text = (4 * (Cdbl(TextBox3.Text) - cdbl(TextBox4.text))) / 60 '(travel time)
 
         Button2.text = "calculated"
-        ' Angle is atan(sin(latitude) * tan(15 degrees per hour * hours)), where 0.0174533 and
-        ' 57.2956 convert between degrees and radians. Latitude 32.75 with correction 0.2133 gives
-        ' about 1.73 degrees at noon.
-        Label10.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (0 + Label3.text))) 'CONVERTS "ATAN" FROM RADIANS TO DEGREES
+        ' Angle is atan(sin(latitude) * tan(15 degrees per hour * hours)), where 3.1416 / 180 and
+        ' 180 / 3.1416 convert between degrees and radians. Latitude 32.75 with correction 0.2133
+        ' gives about 1.73 degrees at noon.
+        Label10.text = (180 / 3.1416) * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Tan((15 * 3.1416 / 180) * (0 + Label3.text))) 'CONVERTS "ATAN" FROM RADIANS TO DEGREES
 
         Label11.text = -label10.text 
 
-        Label14.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (1 + Label3.text)))
+        Label14.text = (180 / 3.1416) * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Tan((15 * 3.1416 / 180) * (1 + Label3.text)))
         
-        Label15.text = 57.29564553093965 * System.Math.Atan(Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (1 - Label3.text)))
+        Label15.text = (180 / 3.1416) * System.Math.Atan(Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Tan((15 * 3.1416 / 180) * (1 - Label3.text)))
 
-        Label18.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (2 + Label3.text)))
+        Label18.text = (180 / 3.1416) * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Tan((15 * 3.1416 / 180) * (2 + Label3.text)))
 
-        Label19.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (2 - Label3.text)))
+        Label19.text = (180 / 3.1416) * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Tan((15 * 3.1416 / 180) * (2 - Label3.text)))
 
-        Label22.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (3 + Label3.text)))
+        Label22.text = (180 / 3.1416) * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Tan((15 * 3.1416 / 180) * (3 + Label3.text)))
 
-        Label23.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (3 - Label3.text)))
+        Label23.text = (180 / 3.1416) * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Tan((15 * 3.1416 / 180) * (3 - Label3.text)))
 
-        Label26.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (4 + Label3.text)))
+        Label26.text = (180 / 3.1416) * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Tan((15 * 3.1416 / 180) * (4 + Label3.text)))
 
-        Label27.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (4 - Label3.text)))
+        Label27.text = (180 / 3.1416) * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Tan((15 * 3.1416 / 180) * (4 - Label3.text)))
 
-        Label30.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (5 + Label3.text)))
+        Label30.text = (180 / 3.1416) * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Tan((15 * 3.1416 / 180) * (5 + Label3.text)))
 
-        Label31.text = 57.29564553093965 * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Tan(0.26180000000000003 * (5 - Label3.text)))
+        Label31.text = (180 / 3.1416) * System.Math.Atan(System.Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Tan((15 * 3.1416 / 180) * (5 - Label3.text)))
 
         ' 15 * (6 +/- correction) can pass 90 degrees, so the six o'clock lines take Atan2 of
         ' sin(latitude) * sin(hour angle) over cos(hour angle), which goes on past 90 degrees.
-        Label34.text = 57.29564553093965 * System.Math.Atan2(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Sin(0.26180000000000003 * (6 + Label3.text)), System.Math.Cos(0.26180000000000003 * (6 + Label3.text)))
+        Label34.text = (180 / 3.1416) * System.Math.Atan2(System.Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Sin((15 * 3.1416 / 180) * (6 + Label3.text)), System.Math.Cos((15 * 3.1416 / 180) * (6 + Label3.text)))
 
-        Label35.text = 57.29564553093965 * System.Math.Atan2(System.Math.Sin(CDbl(TextBox2.Text) * 0.017453333333333335) * System.Math.Sin(0.26180000000000003 * (6 - Label3.text)), System.Math.Cos(0.26180000000000003 * (6 - Label3.text)))
+        Label35.text = (180 / 3.1416) * System.Math.Atan2(System.Math.Sin(CDbl(TextBox2.Text) * (3.1416 / 180)) * System.Math.Sin((15 * 3.1416 / 180) * (6 - Label3.text)), System.Math.Cos((15 * 3.1416 / 180) * (6 - Label3.text)))
     End Sub
 
 #End Region
